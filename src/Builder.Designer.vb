@@ -431,14 +431,13 @@ Partial Class Builder
         '
         'Button3
         '
-        Me.Button3.BackColor = System.Drawing.Color.Transparent
         Me.Button3.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button3.Location = New System.Drawing.Point(7, 19)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(110, 24)
         Me.Button3.TabIndex = 0
         Me.Button3.Text = "Hide Commands"
-        Me.Button3.UseVisualStyleBackColor = False
+        Me.Button3.UseVisualStyleBackColor = True
         '
         'Button24
         '
