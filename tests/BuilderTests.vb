@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 ''' <summary>
 ''' Each test runs on a thread of its own, so My.Forms gives it a fresh Builder, made and shown as
 ''' the program makes it.
